@@ -1,0 +1,80 @@
+Public Class Form1
+
+
+    Dim savefilename As String
+
+    Function GetRandom() As Integer
+        Return New Random().Next(1, 99)
+    End Function
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        lblcurrentno.Text = GetRandom()
+        lbllist.Text = lbllist.Text & lblcurrentno.Text & vbCrLf
+    End Sub
+
+    Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
+        Dim form As New Form1
+        form.Visible = True
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
+        If savefilename = "" Then
+            SaveAs()
+        Else
+            Save()
+        End If
+    End Sub
+
+    Private Sub SaveAs()
+        Try
+            Dim saveto As New SaveFileDialog
+            saveto.Filter = "Dorvovex Bingo File|*.mbin"
+            saveto.ShowDialog()
+            savefilename = saveto.FileName
+
+            Save()
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Save()
+        Try
+            My.Computer.FileSystem.WriteAllText(savefilename, lbllist.Text, False)
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
+        SaveAs()
+    End Sub
+
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
+        NumberOfSheets.Text = InputBox("How Many Sheets?")
+        Form2.ShowDialog()
+    End Sub
+
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
+        Try
+            Dim opener As New OpenFileDialog
+            opener.Filter = "Dorvovex Bingo File|*.mbin"
+            opener.Title = "Open Dorvovex Software Bingo File"
+            opener.ShowDialog()
+            savefilename = opener.FileName
+            lbllist.Text = My.Computer.FileSystem.ReadAllText(opener.FileName)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        AboutBox1.ShowDialog()
+    End Sub
+End Class
