@@ -1,0 +1,27 @@
+' Answers windows as a user would: a timer waits for the window to show, since a modal dialog
+' holds the test's own thread until it closes.
+Module Ui
+    Sub Answer(title As String, act As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick,
+            Sub()
+                For Each window As Form In Application.OpenForms
+                    If window.Visible AndAlso window.Text = title Then
+                        timer.Dispose()
+                        act(window)
+                        Return
+                    End If
+                Next
+            End Sub
+        timer.Start()
+    End Sub
+
+    Function Find(Of T As Control)(parent As Control, Optional text As String = Nothing) As T
+        For Each child As Control In parent.Controls
+            If TypeOf child Is T AndAlso (text Is Nothing OrElse child.Text = text) Then Return child
+            Dim inner As T = Find(Of T)(child, text)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
+End Module
