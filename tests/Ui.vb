@@ -25,3 +25,12 @@ Module Ui
         Return Nothing
     End Function
 End Module
+
+' Closes what a test left open, so that no window outlives it.
+Public MustInherit Class WindowTest
+    <TearDown> Public Sub CloseWindows()
+        For Each window As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            window.Close()
+        Next
+    End Sub
+End Class
