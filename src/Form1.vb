@@ -57,7 +57,7 @@ Public Class Form1
     End Sub
 
     Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
-        NumberOfSheets.Text = InputBox("How Many Sheets?")
+        My.Forms.Form1.NumberOfSheets.Text = InputBox("How Many Sheets?")
         Form2.ShowDialog()
     End Sub
 

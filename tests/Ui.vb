@@ -1,8 +1,11 @@
 ' Answers windows as a user would: a timer waits for the window to show, since a modal dialog
 ' holds the test's own thread until it closes.
-Module Ui
+Friend Module Ui
+    Friend ReadOnly Waiting As New List(Of Timer)
+
     Sub Answer(title As String, act As Action(Of Form))
         Dim timer As New Timer With {.Interval = 200}
+        Waiting.Add(timer)
         AddHandler timer.Tick,
             Sub()
                 For Each window As Form In Application.OpenForms
@@ -29,6 +32,7 @@ End Module
 ' Closes what a test left open, so that no window outlives it.
 Public MustInherit Class WindowTest
     <TearDown> Public Sub CloseWindows()
+        Ui.Waiting.ForEach(Sub(timer) timer.Dispose())
         For Each window As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             window.Close()
         Next
