@@ -1,0 +1,121 @@
+Imports System.IO
+
+Public Class MainWindowTests
+    Inherits WindowTest
+
+    Private folder As String, main As Bingo_Console.Form1
+
+    <SetUp> Public Sub ShowMainWindow()
+        folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        main = Bingo_Console.My.MyProject.Forms.Form1
+        main.Show()
+    End Sub
+
+    <TearDown> Public Sub DeleteFiles()
+        Directory.Delete(folder, True)
+    End Sub
+
+    ' Answers Mono's file dialog as a user does: types the path as the file name and accepts it.
+    Shared Sub Choose(title As String, file As String, accept As String)
+        Ui.Answer(title, Sub(dialog)
+                             Dim name = Ui.Find(Of ComboBox)(dialog, "")
+                             name.Text = file
+                             Ui.Find(Of Button)(dialog, accept).PerformClick()
+                         End Sub)
+    End Sub
+
+    ' Fails the test, instead of hanging it, if a dialog with this title shows.
+    Shared Sub Refuse(title As String)
+        Ui.Answer(title, Sub(dialog)
+                             Ui.Find(Of Button)(dialog, "Cancel").PerformClick()
+                             Assert.Fail(title & " was shown")
+                         End Sub)
+    End Sub
+
+    <Test> Public Sub GenerateNumberShowsANumberAndAddsItToTheList()
+        Dim shown = ""
+        For press = 1 To 3
+            main.Button1.PerformClick()
+            Assert.That(CInt(main.lblcurrentno.Text), [Is].InRange(1, 98))
+            shown &= main.lblcurrentno.Text & vbCrLf
+        Next
+        Assert.AreEqual(shown, main.lbllist.Text)
+    End Sub
+
+    <Test> Public Sub NewOpensASecondVisibleWindowWithAnEmptyList()
+        main.Button1.PerformClick()
+        Dim list = main.lbllist.Text
+        main.NewToolStripMenuItem.PerformClick()
+        Dim second = Application.OpenForms.OfType(Of Bingo_Console.Form1)().Single(Function(window) window IsNot main)
+        Assert.IsTrue(second.Visible)
+        Assert.AreEqual("", second.lbllist.Text)
+        second.Button1.PerformClick()
+        Assert.AreEqual(list, main.lbllist.Text)
+    End Sub
+
+    <Test> Public Sub OpenReadsTheChosenFileThatSaveThenWritesBack()
+        Dim file = Path.Combine(folder, "game.mbin")
+        System.IO.File.WriteAllText(file, "12" & vbCrLf & "7" & vbCrLf)
+        Choose("Open Dorvovex Software Bingo File", file, "Open")
+        main.OpenToolStripMenuItem.PerformClick()
+        Assert.AreEqual("12" & vbCrLf & "7" & vbCrLf, main.lbllist.Text)
+        main.Button1.PerformClick()
+        Refuse("Save As")
+        main.SaveToolStripMenuItem.PerformClick()
+        Assert.AreEqual(main.lbllist.Text, System.IO.File.ReadAllText(file))
+    End Sub
+
+    <Test> Public Sub SaveWithNoFileYetAsksWhereToSave()
+        main.Button1.PerformClick()
+        Dim file = Path.Combine(folder, "first.mbin")
+        Choose("Save As", file, "Save")
+        main.SaveToolStripMenuItem.PerformClick()
+        Assert.AreEqual(main.lbllist.Text, System.IO.File.ReadAllText(file))
+    End Sub
+
+    <Test> Public Sub SaveAsWritesTheChosenFileThatSaveThenUses()
+        main.Button1.PerformClick()
+        Dim file = Path.Combine(folder, "game.mbin")
+        Choose("Save As", file, "Save")
+        main.SaveAsToolStripMenuItem.PerformClick()
+        Assert.AreEqual(main.lbllist.Text, System.IO.File.ReadAllText(file))
+        main.Button1.PerformClick()
+        Refuse("Save As")
+        main.SaveToolStripMenuItem.PerformClick()
+        Assert.AreEqual(main.lbllist.Text, System.IO.File.ReadAllText(file))
+    End Sub
+
+    <Test> Public Sub CancellingOpenOrSaveAsChangesNothing()
+        main.Button1.PerformClick()
+        Dim file = Path.Combine(folder, "game.mbin")
+        Choose("Save As", file, "Save")
+        main.SaveAsToolStripMenuItem.PerformClick()
+        Dim saved = main.lbllist.Text
+        main.Button1.PerformClick()
+        Dim list = main.lbllist.Text
+        Choose("Open Dorvovex Software Bingo File", "", "Cancel")
+        main.OpenToolStripMenuItem.PerformClick()
+        Assert.AreEqual(list, main.lbllist.Text)
+        Choose("Save As", "", "Cancel")
+        main.SaveAsToolStripMenuItem.PerformClick()
+        Assert.AreEqual(saved, System.IO.File.ReadAllText(file))
+    End Sub
+
+    <Test> Public Sub ExitClosesItsWindowAndClosingTheMainWindowEndsTheProgram()
+        main.Close()
+        Dim secondClosed As Boolean, mainStayed As Boolean
+        Ui.Answer("Dorvovex Bingo Console",
+                  Sub(window)
+                      DirectCast(window, Bingo_Console.Form1).NewToolStripMenuItem.PerformClick()
+                      Dim second = Application.OpenForms.OfType(Of Bingo_Console.Form1)().Single(Function(other) other IsNot window)
+                      second.ExitToolStripMenuItem.PerformClick()
+                      secondClosed = Not Application.OpenForms.Cast(Of Form)().Contains(second)
+                      mainStayed = window.Visible
+                      DirectCast(window, Bingo_Console.Form1).NewToolStripMenuItem.PerformClick()
+                      DirectCast(window, Bingo_Console.Form1).ExitToolStripMenuItem.PerformClick()
+                  End Sub)
+        Bingo_Console.My.MyProject.Application.Run(New String() {})
+        Assert.IsTrue(secondClosed)
+        Assert.IsTrue(mainStayed)
+    End Sub
+End Class
