@@ -32,6 +32,19 @@ Public Class MainWindowTests
                          End Sub)
     End Sub
 
+    ' File > Save As, answered with the given file and button.
+    Sub SaveAs(file As String, Optional accept As String = "Save")
+        Choose("Save As", file, accept)
+        main.SaveAsToolStripMenuItem.PerformClick()
+    End Sub
+
+    ' File > Save writes the list to the file already chosen, without asking where.
+    Sub SaveWritesWithoutAsking(file As String)
+        Refuse("Save As")
+        main.SaveToolStripMenuItem.PerformClick()
+        Assert.AreEqual(main.lbllist.Text, System.IO.File.ReadAllText(file))
+    End Sub
+
     <Test> Public Sub GenerateNumberShowsANumberAndAddsItToTheList()
         Dim shown = ""
         For press = 1 To 3
@@ -46,7 +59,7 @@ Public Class MainWindowTests
         main.Button1.PerformClick()
         Dim list = main.lbllist.Text
         main.NewToolStripMenuItem.PerformClick()
-        Dim second = Application.OpenForms.OfType(Of Bingo_Console.Form1)().Single(Function(window) window IsNot main)
+        Dim second = Ui.OtherMainWindow(main)
         Assert.IsTrue(second.Visible)
         Assert.AreEqual("", second.lbllist.Text)
         second.Button1.PerformClick()
@@ -60,9 +73,7 @@ Public Class MainWindowTests
         main.OpenToolStripMenuItem.PerformClick()
         Assert.AreEqual("12" & vbCrLf & "7" & vbCrLf, main.lbllist.Text)
         main.Button1.PerformClick()
-        Refuse("Save As")
-        main.SaveToolStripMenuItem.PerformClick()
-        Assert.AreEqual(main.lbllist.Text, System.IO.File.ReadAllText(file))
+        SaveWritesWithoutAsking(file)
     End Sub
 
     <Test> Public Sub SaveWithNoFileYetAsksWhereToSave()
@@ -76,28 +87,23 @@ Public Class MainWindowTests
     <Test> Public Sub SaveAsWritesTheChosenFileThatSaveThenUses()
         main.Button1.PerformClick()
         Dim file = Path.Combine(folder, "game.mbin")
-        Choose("Save As", file, "Save")
-        main.SaveAsToolStripMenuItem.PerformClick()
+        SaveAs(file)
         Assert.AreEqual(main.lbllist.Text, System.IO.File.ReadAllText(file))
         main.Button1.PerformClick()
-        Refuse("Save As")
-        main.SaveToolStripMenuItem.PerformClick()
-        Assert.AreEqual(main.lbllist.Text, System.IO.File.ReadAllText(file))
+        SaveWritesWithoutAsking(file)
     End Sub
 
     <Test> Public Sub CancellingOpenOrSaveAsChangesNothing()
         main.Button1.PerformClick()
         Dim file = Path.Combine(folder, "game.mbin")
-        Choose("Save As", file, "Save")
-        main.SaveAsToolStripMenuItem.PerformClick()
+        SaveAs(file)
         Dim saved = main.lbllist.Text
         main.Button1.PerformClick()
         Dim list = main.lbllist.Text
         Choose("Open Dorvovex Software Bingo File", "", "Cancel")
         main.OpenToolStripMenuItem.PerformClick()
         Assert.AreEqual(list, main.lbllist.Text)
-        Choose("Save As", "", "Cancel")
-        main.SaveAsToolStripMenuItem.PerformClick()
+        SaveAs("", "Cancel")
         Assert.AreEqual(saved, System.IO.File.ReadAllText(file))
     End Sub
 
@@ -107,7 +113,7 @@ Public Class MainWindowTests
         Ui.Answer("Dorvovex Bingo Console",
                   Sub(window)
                       DirectCast(window, Bingo_Console.Form1).NewToolStripMenuItem.PerformClick()
-                      Dim second = Application.OpenForms.OfType(Of Bingo_Console.Form1)().Single(Function(other) other IsNot window)
+                      Dim second = Ui.OtherMainWindow(window)
                       second.ExitToolStripMenuItem.PerformClick()
                       secondClosed = Not Application.OpenForms.Cast(Of Form)().Contains(second)
                       mainStayed = window.Visible

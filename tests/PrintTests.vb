@@ -50,7 +50,7 @@ Public Class PrintTests
         Dim main = Bingo_Console.My.MyProject.Forms.Form1
         main.Show()
         main.NewToolStripMenuItem.PerformClick()
-        Dim second = Application.OpenForms.OfType(Of Bingo_Console.Form1)().Single(Function(window) window IsNot main)
+        Dim second = Ui.OtherMainWindow(main)
         Assert.AreEqual(1, PrintSheets("1", second).Length)
     End Sub
 

@@ -19,6 +19,11 @@ Friend Module Ui
         timer.Start()
     End Sub
 
+    ' The one open main window besides the given one, such as File > New opens.
+    Function OtherMainWindow(main As Form) As Bingo_Console.Form1
+        Return Application.OpenForms.OfType(Of Bingo_Console.Form1)().Single(Function(window) window IsNot main)
+    End Function
+
     Function Find(Of T As Control)(parent As Control, Optional text As String = Nothing) As T
         For Each child As Control In parent.Controls
             If TypeOf child Is T AndAlso (text Is Nothing OrElse child.Text = text) Then Return child
