@@ -4,11 +4,19 @@ Public Class Form1
     Dim savefilename As String
 
     Function GetRandom() As Integer
-        Return New Random().Next(1, 99)
+        ' One Random for every call, drawing from 1 to 98 only the numbers not in the list yet; 0 once
+        ' all of them are there.
+        Static generator As New Random
+        Dim called As String() = lbllist.Lines
+        Dim left As Integer() = Enumerable.Range(1, 98).Where(Function(number) Not called.Contains(number.ToString)).ToArray
+        If left.Length = 0 Then Return 0
+        Return left(generator.Next(left.Length))
     End Function
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        lblcurrentno.Text = GetRandom()
+        Dim number As Integer = GetRandom()
+        If number = 0 Then Exit Sub
+        lblcurrentno.Text = number
         lbllist.Text = lbllist.Text & lblcurrentno.Text & vbCrLf
     End Sub
 
@@ -33,7 +41,7 @@ Public Class Form1
         Try
             Dim saveto As New SaveFileDialog
             saveto.Filter = "Dorvovex Bingo File|*.mbin"
-            saveto.ShowDialog()
+            If saveto.ShowDialog() <> DialogResult.OK Then Exit Sub
             savefilename = saveto.FileName
 
             Save()
@@ -48,7 +56,7 @@ Public Class Form1
             My.Computer.FileSystem.WriteAllText(savefilename, lbllist.Text, False)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Sorry there is a problem saving")
         End Try
     End Sub
 
@@ -66,7 +74,7 @@ Public Class Form1
             Dim opener As New OpenFileDialog
             opener.Filter = "Dorvovex Bingo File|*.mbin"
             opener.Title = "Open Dorvovex Software Bingo File"
-            opener.ShowDialog()
+            If opener.ShowDialog() <> DialogResult.OK Then Exit Sub
             savefilename = opener.FileName
             lbllist.Text = My.Computer.FileSystem.ReadAllText(opener.FileName)
         Catch ex As Exception

@@ -55,6 +55,14 @@ Public Class MainWindowTests
         Assert.AreEqual(shown, main.lbllist.Text)
     End Sub
 
+    <Test> Public Sub GenerateNumberCallsEachNumberOnceUntilAllAreCalled()
+        For press = 1 To 99
+            main.Button1.PerformClick()
+        Next
+        Dim called = main.lbllist.Text.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(number) CInt(number))
+        Assert.That(called, [Is].EquivalentTo(Enumerable.Range(1, 98)))
+    End Sub
+
     <Test> Public Sub NewOpensASecondVisibleWindowWithAnEmptyList()
         main.Button1.PerformClick()
         Dim list = main.lbllist.Text
@@ -91,6 +99,21 @@ Public Class MainWindowTests
         Assert.AreEqual(main.lbllist.Text, System.IO.File.ReadAllText(file))
         main.Button1.PerformClick()
         SaveWritesWithoutAsking(file)
+    End Sub
+
+    <Test> Public Sub SaveThatCannotWriteSaysSo()
+        main.Button1.PerformClick()
+        Dim file = Path.Combine(folder, "game.mbin")
+        SaveAs(file)
+        System.IO.File.Delete(file)
+        Directory.CreateDirectory(file)
+        Dim told = False
+        Ui.Answer("Sorry there is a problem saving", Sub(message)
+                                                          told = True
+                                                          Ui.Find(Of Button)(message, "OK").PerformClick()
+                                                      End Sub)
+        main.SaveToolStripMenuItem.PerformClick()
+        Assert.IsTrue(told)
     End Sub
 
     <Test> Public Sub CancellingOpenOrSaveAsChangesNothing()

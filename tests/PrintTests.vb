@@ -8,7 +8,7 @@ Public Class PrintTests
     Shared ReadOnly Pdfs As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
 
     ' File > Print Bingo Sheets as a user answers it; returns the text of each PDF printed.
-    Shared Function PrintSheets(count As String, Optional main As Bingo_Console.Form1 = Nothing) As String()
+    Shared Function PrintSheets(count As String, Optional main As Bingo_Console.Form1 = Nothing, Optional print As String = "OK") As String()
         Directory.CreateDirectory(Pdfs)
         Dim before = Directory.GetFiles(Pdfs)
         main = If(main, Bingo_Console.My.MyProject.Forms.Form1)
@@ -17,7 +17,7 @@ Public Class PrintTests
                                       Ui.Find(Of TextBox)(prompt).Text = count
                                       Ui.Find(Of Button)(prompt, "OK").PerformClick()
                                   End Sub)
-        Ui.Answer("Print", Sub(dialog) Ui.Find(Of Button)(dialog, "OK").PerformClick())
+        Ui.Answer("Print", Sub(dialog) Ui.Find(Of Button)(dialog, print).PerformClick())
         Ui.Answer("Making Sheets", Sub(sheets) sheets.Close())
         main.PrintToolStripMenuItem.PerformClick()
         Do While Output("lpstat", "-o") <> ""
@@ -43,6 +43,7 @@ Public Class PrintTests
                 Assert.AreEqual(6, numbers.Length, row)
                 Assert.That(numbers, Has.All.InRange(1, 98))
             Next
+            Assert.That(Regex.Matches(sheet, "-(\d+)-").Cast(Of Match).Select(Function(m) CInt(m.Groups(1).Value)), [Is].Unique)
         Next
     End Sub
 
@@ -54,7 +55,13 @@ Public Class PrintTests
         Assert.AreEqual(1, PrintSheets("1", second).Length)
     End Sub
 
-    <Test> Public Sub NoSheetsPrintNothing()
+    <Test> Public Sub NoSheetsOrNoCountPrintNothing()
         Assert.IsEmpty(PrintSheets("0"))
+        Assert.IsEmpty(PrintSheets(""))
+    End Sub
+
+    <Test> Public Sub CancellingThePrintDialogPrintsNothingAndPrintingLaterStillWorks()
+        Assert.IsEmpty(PrintSheets("2", print:="Cancel"))
+        Assert.AreEqual(1, PrintSheets("1").Length)
     End Sub
 End Class
