@@ -38,12 +38,14 @@ Public Class PrintTests
             Dim lines = sheet.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(line) line.Trim() <> "" AndAlso line.Trim() <> vbFormFeed).ToArray()
             Assert.AreEqual("Dorvovex Software Bingo Console", lines(0).Trim())
             Assert.AreEqual(7, lines.Length, sheet)
+            Dim onSheet As New List(Of Integer)
             For Each row In lines.Skip(1)
                 Dim numbers = (From m As Match In Regex.Matches(row, "-(\d+)-") Select CInt(m.Groups(1).Value)).ToArray()
                 Assert.AreEqual(6, numbers.Length, row)
                 Assert.That(numbers, Has.All.InRange(1, 98))
+                onSheet.AddRange(numbers)
             Next
-            Assert.That(Regex.Matches(sheet, "-(\d+)-").Cast(Of Match).Select(Function(m) CInt(m.Groups(1).Value)), [Is].Unique)
+            Assert.That(onSheet, [Is].Unique)
         Next
     End Sub
 
