@@ -17,8 +17,12 @@ Public Class PrintTests
                                       Ui.Find(Of TextBox)(prompt).Text = count
                                       Ui.Find(Of Button)(prompt, "OK").PerformClick()
                                   End Sub)
-        Ui.Answer("Print", Sub(dialog) Ui.Find(Of Button)(dialog, print).PerformClick())
-        Ui.Answer("Making Sheets", Sub(sheets) sheets.Close())
+        ' The sheet window shows behind the print dialog, so it is closed only once printing is chosen;
+        ' Cancel closes it by itself.
+        Ui.Answer("Print", Sub(dialog)
+                               Ui.Find(Of Button)(dialog, print).PerformClick()
+                               If print = "OK" Then Ui.Answer("Making Sheets", Sub(sheets) sheets.Close())
+                           End Sub)
         main.PrintToolStripMenuItem.PerformClick()
         Do While Output("lpstat", "-o") <> ""
             Threading.Thread.Sleep(200)
